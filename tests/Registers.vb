@@ -1,0 +1,66 @@
+Imports System.IO
+Imports System.Reflection
+Imports Palestra.dbPALESTRADataSetTableAdapters
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a database of the test's own, and the dialogs that a click opens.
+''' </summary>
+Module Registers
+
+    ''' <summary>
+    ''' Points |DataDirectory| at a new folder, so that the forms made after this make their own
+    ''' database there, and adds the given clients to it.
+    ''' </summary>
+    Sub NewDatabase(ParamArray clients() As String)
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        For Each client As String In clients
+            Dim fields() As String = client.Split(" "c)
+            Call New TabClientiTableAdapter().Insert(fields(0), fields(1), fields(2), New Date(1980, 5, 17))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The clients now in the database, each as "Nome Cognome ArchiviaCome".
+    ''' </summary>
+    Function Clients() As String()
+        Dim dataSet As New dbPALESTRADataSet
+        Call New TabClientiTableAdapter().Fill(dataSet.TabClienti)
+        Return dataSet.TabClienti.Rows.Cast(Of DataRow).Select(Function(row) $"{row("Nome")} {row("Cognome")} {row("ArchiviaCome")}").ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button and hands the modal dialog that it opens to answer; returns that dialog,
+    ''' or Nothing when none opened.
+    ''' </summary>
+    Function OnDialog(ByVal button As Control, ByVal answer As Action(Of Form)) As Form
+        Dim dialog As Form = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   If dialog IsNot Nothing Then
+                                       timer.Stop()
+                                       answer(dialog)
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            DirectCast(button, Button).PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
+        Return dialog
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button and answers the message box it opens with the button captioned answer; returns its message.
+    ''' </summary>
+    Function Reply(ByVal button As Control, ByVal answer As String) As String
+        Dim box As Form = OnDialog(button, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = answer).PerformClick())
+        ' Mono's message box draws its text and keeps it in this field.
+        Return If(box Is Nothing, Nothing, CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
+    End Function
+End Module
