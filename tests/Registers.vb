@@ -10,12 +10,12 @@ Imports Palestra.dbPALESTRADataSetTableAdapters
 Module Registers
 
     ''' <summary>
-    ''' Points |DataDirectory| at a new folder, so that the forms made after this make their own
-    ''' database there, and adds the given clients to it.
+    ''' Points |DataDirectory| at the tests' own folder and deletes the database there, so that the forms
+    ''' made after this make a new one, and adds the given clients to it.
     ''' </summary>
     Sub NewDatabase(ParamArray clients() As String)
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")).FullName
+        File.Delete(Path.Combine(folder, "dbPALESTRA.mdb"))
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
         For Each client As String In clients
             Dim fields() As String = client.Split(" "c)
