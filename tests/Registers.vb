@@ -56,7 +56,8 @@ Module Registers
     End Function
 
     ''' <summary>
-    ''' Clicks the button and answers the message box it opens with the button captioned answer; returns its message.
+    ''' Clicks the button and answers the message box it opens with the button captioned answer;
+    ''' returns its message, or Nothing when none opened.
     ''' </summary>
     Function Reply(ByVal button As Control, ByVal answer As String) As String
         Dim box As Form = OnDialog(button, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = answer).PerformClick())
