@@ -24,7 +24,8 @@ Namespace Global.System.Data.OleDb
             Dim source As String = Regex.Match(connectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value
             Dim database As String = source.Replace("|DataDirectory|", dataDirectory).Replace("\"c, Path.DirectorySeparatorChar)
             Dim missing As Boolean = Not IO.File.Exists(database)
-            Sqlite = New SqliteConnection("Data Source=" & database)
+            ' Like Jet, which retries a locked database only briefly, a command gives up after a second.
+            Sqlite = New SqliteConnection("Data Source=" & database & ";Default Timeout=1")
             If missing Then
                 Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.ChangeExtension(Path.GetFileName(database), ".sql"))
                 Sqlite.Open()
@@ -35,7 +36,13 @@ Namespace Global.System.Data.OleDb
             End If
         End Sub
 
+        ''' <summary>
+        ''' Like the real provider's, a connection that is already open refuses to open again.
+        ''' </summary>
         Public Sub Open()
+            If Sqlite.State = ConnectionState.Open Then
+                Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
+            End If
             Sqlite.Open()
         End Sub
 
