@@ -37,8 +37,10 @@ Public Class Form1
             TabClientiDataGridView.Enabled = True
             TabClientiDataGridView.Refresh()
             If TabClientiDataGridView.RowCount > 0 Then
-                ' Column 1 because column 0 is hidden.
-                TabClientiDataGridView(1, 0).Selected = True ' Cursore in prima riga
+                ' Column 1 because column 0 is hidden. Leaving the current row first makes the grid
+                ' enter row 0 even when it was already current, so RowEnter refills the fields.
+                TabClientiDataGridView.CurrentCell = Nothing
+                TabClientiDataGridView.CurrentCell = TabClientiDataGridView(1, 0) ' Cursore in prima riga
             End If
             btnNEW.Text = "Nuovo"
         End If
@@ -71,12 +73,15 @@ Public Class Form1
             MsgBox("Inserito")
         Catch ex As Exception
             MsgBox("Errore non Previsto" & ex.Message, MsgBoxStyle.Critical)
+            ' Entry goes on, so the input can be saved again.
+            Exit Sub
         End Try
 
         btnSAVE.Enabled = False
         btnUPDATE.Enabled = True
         TabClientiDataGridView.Enabled = True
-        TabClientiDataGridView(1, TabClientiDataGridView.RowCount - 1).Selected = True
+        TabClientiDataGridView.CurrentCell = TabClientiDataGridView(1, TabClientiDataGridView.RowCount - 1)
+        btnNEW.Text = "Nuovo"
     End Sub
     ' PULSANTE AGGIORNARE
     Private Sub btnUPDATE_Click(sender As System.Object, e As System.EventArgs) Handles btnUPDATE.Click
@@ -104,8 +109,8 @@ Public Class Form1
         txtNome.Text = CStr(TabClientiDataGridView(1, e.RowIndex).Value)
         txtCognome.Text = CStr(TabClientiDataGridView(2, e.RowIndex).Value)
         txtArchiviaCome.Text = CStr(TabClientiDataGridView(3, e.RowIndex).Value)
-        ' A null birth date in the row makes CDate throw.
-        dtpDataDiNascita.Value = CDate(TabClientiDataGridView(4, e.RowIndex).Value)
+        ' A row without a birth date shows today's, as Nuovo does.
+        dtpDataDiNascita.Value = If(IsDBNull(TabClientiDataGridView(4, e.RowIndex).Value), Now, CDate(TabClientiDataGridView(4, e.RowIndex).Value))
 
     End Sub
 
@@ -116,8 +121,12 @@ Public Class Form1
         Dim risposta As DialogResult = MessageBox.Show(mess, titolo, messa)
         If risposta = DialogResult.Yes Then
             ' Deletes the row last entered in the grid.
-            Me.TabClientiTableAdapter.DeleteQuery(idAzienda)
-            Me.TabClientiTableAdapter.Fill(Me.DbPALESTRADataSet.TabClienti)
+            Try
+                Me.TabClientiTableAdapter.DeleteQuery(idAzienda)
+                Me.TabClientiTableAdapter.Fill(Me.DbPALESTRADataSet.TabClienti)
+            Catch ex As Exception
+                MsgBox("Errore non Previsto" & ex.Message, MsgBoxStyle.Critical)
+            End Try
         End If
     End Sub
 End Class

@@ -36,19 +36,24 @@ Public Class Form2
         txtNome.Text = TabClientiDataGridView.Item(1, e.RowIndex).Value    'Nome
         txtCognome.Text = TabClientiDataGridView.Item(2, e.RowIndex).Value 'Cognome
         txtArchiviaCome.Text = TabClientiDataGridView.Item(3, e.RowIndex).Value 'ArchiviaCome
-        dtpDataDiNascita.Value = TabClientiDataGridView.Item(4, e.RowIndex).Value 'Data Di Nascita
+        dtpDataDiNascita.Value = If(IsDBNull(TabClientiDataGridView.Item(4, e.RowIndex).Value), Now, TabClientiDataGridView.Item(4, e.RowIndex).Value) 'Data Di Nascita, oggi se manca
         btnUPDATE.Enabled() = True
     End Sub
 
 #Region "Save Record"
     Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
-        insertRECORD()
+        ' A refused or failed save stays in entry, so the input can be saved again.
+        If Not insertRECORD() Then Exit Sub
         btnSAVE.Enabled() = False
         btnUPDATE.Enabled() = True
         TabClientiDataGridView.Enabled() = True
+        btnNEW.Text = "Nuovo"
     End Sub
 
-    Public Sub insertRECORD()
+    ''' <summary>
+    ''' Returns whether the record was saved.
+    ''' </summary>
+    Public Function insertRECORD() As Boolean
         Dim c As Control 'Uso un componente generico chiamato c
         ' Checks every TextBox on the form in Controls order and stops at the first empty one, so
         ' the fields after it keep their old colour.
@@ -58,7 +63,7 @@ Public Class Form2
                     MsgBox("Attenzione! Campi insufficenti") 'Messaggio da visualizzare
                     c.BackColor = Color.Cyan 'Cambio sfondo
                     c.Focus() 'Mette il focus sul campo da modificare
-                    Exit Sub 'Interrompe la procedura
+                    Return False 'Interrompe la procedura
                 Else
                     c.BackColor = Color.White 'Cambio sfondo
                 End If
@@ -80,15 +85,19 @@ Public Class Form2
             ' The INSERT does not set idAzienda, so reloading is what brings the new row's id into
             ' the grid.
             Call loadTABLE()
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
+        Finally
+            dbConn.Close()
         End Try
-    End Sub
+    End Function
 #End Region
 
 #Region "Delete Record"
     ''' <summary>
-    ''' There is no Try here: btnDEL_Click catches the failures.
+    ''' There is no Try here: btnDEL_Click catches the failures and closes the connection.
     ''' </summary>
     Private Sub deleteRECORD()
         dbConn.Open()
@@ -109,6 +118,8 @@ Public Class Form2
                 Call loadTABLE()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                dbConn.Close()
             End Try
         End If
     End Sub
@@ -137,6 +148,8 @@ Public Class Form2
             Call loadTABLE()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            dbConn.Close()
         End Try
     End Sub
 #End Region
@@ -167,7 +180,10 @@ Public Class Form2
             TabClientiDataGridView.Refresh()
             ' An empty table has no row 0.
             If TabClientiDataGridView.Rows.Count > 0 Then
-                TabClientiDataGridView.Rows(0).Cells(1).Selected = True
+                ' Leaving the current row first makes the grid enter row 0 even when it was already
+                ' current, so RowEnter refills the fields.
+                TabClientiDataGridView.CurrentCell = Nothing
+                TabClientiDataGridView.CurrentCell = TabClientiDataGridView.Rows(0).Cells(1)
             End If
 
             btnNEW.Text = "Nuovo"

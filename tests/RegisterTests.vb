@@ -53,9 +53,16 @@ Public Class RegisterTests
             Assert.Equal("  ", Fields(form))
             Assert.False(Grid(form).Enabled)
             SetFields(form, "Luigi Verdi VERDI")
+            Using Execute("BEGIN IMMEDIATE")
+                Assert.Contains("locked", Reply(form.Controls("btnSAVE"), "OK"))
+            End Using
+            Assert.Equal("Annulla", form.Controls("btnNEW").Text)
+            Assert.False(Grid(form).Enabled)
             Assert.Equal(said, Reply(form.Controls("btnSAVE"), "OK"))
             Assert.Equal({"Mario Rossi ROSSI", "Luigi Verdi VERDI"}, Clients())
             Assert.Equal("Verdi", Grid(form)(2, 1).Value)
+            Assert.Equal("Nuovo", form.Controls("btnNEW").Text)
+            Assert.All(Grid(form).SelectedCells.Cast(Of DataGridViewCell), Sub(cell) Assert.Equal(Grid(form).CurrentRow.Index, cell.RowIndex))
         End Using
     End Sub
 
@@ -67,8 +74,10 @@ Public Class RegisterTests
             Assert.Equal("Attenzione! Campi insufficenti", Reply(form.Controls("btnSAVE"), "OK"))
             Assert.Equal(Color.Cyan, form.Controls("txtCognome").BackColor)
             Assert.Equal({"Mario Rossi ROSSI"}, Clients())
+            Assert.True(form.Controls("btnSAVE").Enabled)
             Click(form, "btnNEW")
             Assert.Equal("Nuovo", form.Controls("btnNEW").Text)
+            Assert.Equal("Mario Rossi ROSSI", Fields(form))
             Assert.Equal(Color.White, form.Controls("txtCognome").BackColor)
             Assert.True(Grid(form).Enabled)
             Assert.False(form.Controls("btnSAVE").Enabled)
@@ -80,9 +89,23 @@ Public Class RegisterTests
         Using form As Form = Show(register, "Mario Rossi ROSSI", "Anna Bianchi BIANCHI")
             Grid(form).CurrentCell = Grid(form)(1, 1)
             SetFields(form, "Anna Verdi VERDI")
-            Click(form, "btnUPDATE")
+            Using Execute("BEGIN IMMEDIATE")
+                Assert.Contains("locked", Reply(form.Controls("btnUPDATE"), "OK"))
+            End Using
+            Reply(form.Controls("btnUPDATE"), "OK")
             Assert.Equal({"Mario Rossi ROSSI", "Anna Verdi VERDI"}, Clients())
             Assert.Equal("Verdi", Grid(form)(2, 1).Value)
+        End Using
+    End Sub
+
+    <Theory, InlineData(GetType(Form1)), InlineData(GetType(Form2))>
+    Public Sub AClientWithNoBirthDateIsListed(ByVal register As Type)
+        NewDatabase("Mario Rossi ROSSI", "Anna Bianchi BIANCHI")
+        Execute("UPDATE TabClienti SET DataDiNascita = NULL WHERE idAzienda = (SELECT MAX(idAzienda) FROM TabClienti)").Dispose()
+        Using form As Form = DirectCast(Activator.CreateInstance(register), Form)
+            form.Show()
+            Grid(form).CurrentCell = Grid(form)(1, 1)
+            Assert.Equal("Anna Bianchi BIANCHI", Fields(form))
         End Using
     End Sub
 
@@ -101,7 +124,11 @@ Public Class RegisterTests
             Grid(form).CurrentCell = Grid(form)(1, 1)
             Assert.Equal("Sicuro di voler eliminare il record selezionato?", Reply(form.Controls("btnDEL"), "No"))
             Assert.Equal(2, Clients().Length)
-            Reply(form.Controls("btnDEL"), "Yes")
+            Using Execute("BEGIN IMMEDIATE")
+                Assert.Contains("locked", Reply(form.Controls("btnDEL"), "Yes", "OK"))
+            End Using
+            Assert.Equal(2, Clients().Length)
+            Reply(form.Controls("btnDEL"), "Yes", "OK")
             Assert.Equal({"Mario Rossi ROSSI"}, Clients())
             Assert.Equal(1, Grid(form).RowCount)
         End Using

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 Imports Palestra.dbPALESTRADataSetTableAdapters
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -24,6 +25,19 @@ Module Registers
     End Sub
 
     ''' <summary>
+    ''' Runs the SQL on the tests' database as another program would, and returns its connection
+    ''' still open, so that a lock it takes holds until the connection is disposed.
+    ''' </summary>
+    Function Execute(ByVal sql As String) As IDisposable
+        Dim connection As New SqliteConnection("Data Source=" & Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "dbPALESTRA.mdb"))
+        connection.Open()
+        Using command As New SqliteCommand(sql, connection)
+            command.ExecuteNonQuery()
+        End Using
+        Return connection
+    End Function
+
+    ''' <summary>
     ''' The clients now in the database, each as "Nome Cognome ArchiviaCome".
     ''' </summary>
     Function Clients() As String()
@@ -33,17 +47,20 @@ Module Registers
     End Function
 
     ''' <summary>
-    ''' Clicks the button and hands the modal dialog that it opens to answer; returns that dialog,
-    ''' or Nothing when none opened.
+    ''' Clicks the button and hands the modal dialogs that it opens, one after the other, to the
+    ''' answers; returns the last dialog, or Nothing when none opened.
     ''' </summary>
-    Function OnDialog(ByVal button As Control, ByVal answer As Action(Of Form)) As Form
+    Function OnDialog(ByVal button As Control, ByVal ParamArray answers() As Action(Of Form)) As Form
         Dim dialog As Form = Nothing
+        Dim answered As Integer = 0
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                   If dialog IsNot Nothing Then
-                                       timer.Stop()
-                                       answer(dialog)
+                                   Dim shown As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f IsNot dialog)
+                                   If shown IsNot Nothing Then
+                                       dialog = shown
+                                       answered += 1
+                                       If answered = answers.Length Then timer.Stop()
+                                       answers(answered - 1)(dialog)
                                    End If
                                End Sub
         timer.Start()
@@ -56,11 +73,11 @@ Module Registers
     End Function
 
     ''' <summary>
-    ''' Clicks the button and answers the message box it opens with the button captioned answer;
-    ''' returns its message, or Nothing when none opened.
+    ''' Clicks the button and answers the message boxes it opens, in turn, with the buttons captioned
+    ''' answers; returns the last one's message, or Nothing when none opened.
     ''' </summary>
-    Function Reply(ByVal button As Control, ByVal answer As String) As String
-        Dim box As Form = OnDialog(button, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = answer).PerformClick())
+    Function Reply(ByVal button As Control, ByVal ParamArray answers() As String) As String
+        Dim box As Form = OnDialog(button, answers.Select(Function(answer) New Action(Of Form)(Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = answer).PerformClick())).ToArray())
         ' Mono's message box draws its text and keeps it in this field.
         Return If(box Is Nothing, Nothing, CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
     End Function
