@@ -53,9 +53,7 @@ Public Class RegisterTests
             Assert.Equal("  ", Fields(form))
             Assert.False(Grid(form).Enabled)
             SetFields(form, "Luigi Verdi VERDI")
-            Using Execute("BEGIN IMMEDIATE")
-                Assert.Contains("locked", Reply(form.Controls("btnSAVE"), "OK"))
-            End Using
+            Assert.Contains("locked", ReplyLocked(form.Controls("btnSAVE"), "OK"))
             Assert.Equal("Annulla", form.Controls("btnNEW").Text)
             Assert.False(Grid(form).Enabled)
             Assert.Equal(said, Reply(form.Controls("btnSAVE"), "OK"))
@@ -89,9 +87,7 @@ Public Class RegisterTests
         Using form As Form = Show(register, "Mario Rossi ROSSI", "Anna Bianchi BIANCHI")
             Grid(form).CurrentCell = Grid(form)(1, 1)
             SetFields(form, "Anna Verdi VERDI")
-            Using Execute("BEGIN IMMEDIATE")
-                Assert.Contains("locked", Reply(form.Controls("btnUPDATE"), "OK"))
-            End Using
+            Assert.Contains("locked", ReplyLocked(form.Controls("btnUPDATE"), "OK"))
             Reply(form.Controls("btnUPDATE"), "OK")
             Assert.Equal({"Mario Rossi ROSSI", "Anna Verdi VERDI"}, Clients())
             Assert.Equal("Verdi", Grid(form)(2, 1).Value)
@@ -124,9 +120,7 @@ Public Class RegisterTests
             Grid(form).CurrentCell = Grid(form)(1, 1)
             Assert.Equal("Sicuro di voler eliminare il record selezionato?", Reply(form.Controls("btnDEL"), "No"))
             Assert.Equal(2, Clients().Length)
-            Using Execute("BEGIN IMMEDIATE")
-                Assert.Contains("locked", Reply(form.Controls("btnDEL"), "Yes", "OK"))
-            End Using
+            Assert.Contains("locked", ReplyLocked(form.Controls("btnDEL"), "Yes", "OK"))
             Assert.Equal(2, Clients().Length)
             Reply(form.Controls("btnDEL"), "Yes", "OK")
             Assert.Equal({"Mario Rossi ROSSI"}, Clients())

@@ -81,4 +81,13 @@ Module Registers
         ' Mono's message box draws its text and keeps it in this field.
         Return If(box Is Nothing, Nothing, CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
     End Function
+
+    ''' <summary>
+    ''' Replies as Reply does, while another program holds the database locked against writes.
+    ''' </summary>
+    Function ReplyLocked(ByVal button As Control, ByVal ParamArray answers() As String) As String
+        Using Execute("BEGIN IMMEDIATE")
+            Return Reply(button, answers)
+        End Using
+    End Function
 End Module
