@@ -30,7 +30,7 @@ Public Class Form2
         TabClientiDataGridView.Columns("DataDiNascita").Visible = False 'Oppure così
     End Sub
 
-    Private Sub dgvTabClienti_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TabClientiDataGridView.RowEnter
+    Private Sub TabClientiDataGridView_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TabClientiDataGridView.RowEnter
         idAzienda = TabClientiDataGridView.Item(0, e.RowIndex).Value
         ToolStripStatusLabel1.Text = "Azienda: " & idAzienda
         txtNome.Text = TabClientiDataGridView.Item(1, e.RowIndex).Value    'Nome
